@@ -174,6 +174,11 @@ Public Class Form1
     End Sub
 
     Private Sub cu_ProgressChanged(actprogress As Integer, overall As Integer, path As String) Handles cu.ProgressChanged
+        'Wird von bgw_install aus aufgerufen: die Steuerelemente nur im UI-Thread ändern
+        If InvokeRequired Then
+            Invoke(Sub() cu_ProgressChanged(actprogress, overall, path))
+            Return
+        End If
         pb_s4_progress.Maximum = overall
         pb_s4_progress.Value = actprogress
         lbl_s4_progress.Text = "Installiere Karte: Datei " & actprogress & " von " & overall & ": " & path
@@ -361,12 +366,13 @@ Public Class Form1
 
     Private Sub cmd_s5_weiter_Click(sender As Object, e As EventArgs) Handles cmd_s5_weiter.Click
         For Each s As String In My.Computer.FileSystem.GetFiles(path & "\AILists\", FileIO.SearchOption.SearchAllSubDirectories, "*.cfg")
-            cmb_s6_ailists.Items.Add(s.Replace(path & "AILists\", "").Replace(".cfg", ""))
+            'Unter Mono liefert GetFiles den Pfad mit "/", daher beide Seiten mit "\" vergleichen
+            cmb_s6_ailists.Items.Add(s.Replace("/", "\").Replace(path.Replace("/", "\") & "AILists\", "").Replace(".cfg", ""))
         Next
         changeTab(tp_6)
     End Sub
 
-    Private Sub cmb_s6_ailists_TextChanged(sender As Object, e As EventArgs) Handles cmb_s6_ailists.TextChanged
+    Private Sub cmb_s6_ailists_TextChanged(sender As Object, e As EventArgs) Handles cmb_s6_ailists.TextChanged, cmb_s6_ailists.SelectedIndexChanged
         lv_ailist.Groups.Clear()
         lv_ailist.Items.Clear()
         Dim strinput() As String
@@ -421,7 +427,7 @@ Public Class Form1
 
     Private Sub cmd_s7_fin_Click(sender As Object, e As EventArgs) Handles cmd_s7_fin.Click
         If sw_s7_start.Status = MetroSuite.MetroSwitch.CurrentStatus.Left Then
-            Process.Start(txt_s1_omsipath.Text & "\Omsi.exe")
+            Process.Start(txt_s1_omsipath.Text & "\OMSI.exe")
         End If
         My.Computer.FileSystem.DeleteDirectory(path, FileIO.DeleteDirectoryOption.DeleteAllContents)
         End

@@ -1,0 +1,4 @@
+Part of the OMSI stand-in (stubs/omsi): scenery object
+
+[mesh]
+laterne.o3d
