@@ -54,6 +54,18 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub Step5_ClipboardButtonCopiesItsList()
+        Dim omsi As String = CopyOmsi()
+        RunForm(Sub(f)
+                    InstallTo(f, omsi)
+                    f.TabControl1.SelectedTab = f.TabPage2
+                    f.lb_splines.Items.Add("Splines\Generic\Strasse.sli")
+                    f.cmd_zwischenablage_spline.PerformClick()
+                    Assert.Equal("Splines\Generic\Gleis.sli" & vbNewLine & "Splines\Generic\Strasse.sli" & vbNewLine, Clipboard.GetText())
+                End Sub)
+    End Sub
+
+    <Fact>
     Sub Step6_ShowsAndInstallsTheChosenAiList()
         Dim omsi As String = CopyOmsi()
         My.Computer.FileSystem.CopyDirectory(Path.Combine(Stubs, "omsi-addon"), omsi, True)

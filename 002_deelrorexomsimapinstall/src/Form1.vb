@@ -4,7 +4,7 @@ Public Class Form1
     Private Declare Function ReleaseCapture Lib "user32" () As Integer
 
     Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, _
-    ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As Object) As Integer
+    ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
 
     Dim mouseOffset As Point
     Private Const HTCAPTION As Short = 2
@@ -86,7 +86,7 @@ Public Class Form1
         changeTab(tp_1)
     End Sub
 
-    Private Sub MetroLinkLabel1_Click(sender As Object, e As EventArgs) Handles MetroLinkLabel1.Click
+    Private Sub MetroLinkLabel1_Click(sender As Object, e As EventArgs) Handles MetroLinkLabel1.Click, MetroLinkLabel3.Click
         Process.Start("https://www.installer-site.example")
     End Sub
 
@@ -362,6 +362,26 @@ Public Class Form1
 
     Private Sub cmd_s5_refresh_Click(sender As Object, e As EventArgs) Handles cmd_s5_refresh.Click
         bgw_loadmap.RunWorkerAsync()
+    End Sub
+
+    Private Sub cmd_zwischenablage_object_Click(sender As Object, e As EventArgs) Handles cmd_zwischenablage_object.Click
+        zwischenablage(lb_objects)
+    End Sub
+
+    Private Sub cmd_zwischenablage_spline_Click(sender As Object, e As EventArgs) Handles cmd_zwischenablage_spline.Click
+        zwischenablage(lb_splines)
+    End Sub
+
+    Private Sub cmd_zwischenablage_text_Click(sender As Object, e As EventArgs) Handles cmd_zwischenablage_text.Click
+        zwischenablage(lb_textures)
+    End Sub
+
+    Sub zwischenablage(lb As ListBox)
+        Dim text As String = ""
+        For Each s As String In lb.Items
+            text = text & s & vbNewLine
+        Next
+        If text <> "" Then Clipboard.SetText(text)
     End Sub
 
     Private Sub cmd_s5_weiter_Click(sender As Object, e As EventArgs) Handles cmd_s5_weiter.Click
