@@ -2,7 +2,7 @@ Imports System.Threading
 
 <Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
 
-' Runs Form1 as the program does: on an STA thread of its own, with its messages pumped.
+' Runs Form1 as the program does: shown on an STA thread, with its messages pumped.
 Module Gui
     Public ReadOnly Stubs As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
     Public ReadOnly TempFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\OMSI-Map\"
