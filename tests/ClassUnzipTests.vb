@@ -9,7 +9,7 @@ Public Class ClassUnzipTests
     Private ReadOnly Progress As New List(Of String)
     Private Finished As Integer()
 
-    ' An archive as zip tools write it: a folder's entry before its files.
+    ' An archive as zip tools write it: a folder's entry before its files, where the entries name one.
     Function MakeZip(ParamArray entries As String()) As String
         Dim zip As String = Path.Combine(Path.GetDirectoryName(Target), "test.zip")
         Using archive As ZipArchive = ZipFile.Open(zip, ZipArchiveMode.Create)
@@ -39,10 +39,10 @@ Public Class ClassUnzipTests
     <Theory, InlineData("001"), InlineData("002")>
     Sub FoldersAndFiles_AreCountedAndWritten(library As String)
         Directory.CreateDirectory(Target)
-        Unzip(library, MakeZip("Maps/", "Maps/a.map", "Maps/b.map"))
-        Assert.Equal({"1/3 Maps\", "2/3 Maps\a.map", "3/3 Maps\b.map"}, Progress)
+        Unzip(library, MakeZip("Maps/", "Maps/a.map", "Texture/b.bmp"))
+        Assert.Equal({"1/3 Maps\", "2/3 Maps\a.map", "3/3 Texture\b.bmp"}, Progress)
         Assert.Equal({3, 0}, Finished)
-        Assert.Equal("neu Maps/b.map", File.ReadAllText(Path.Combine(Target, "Maps", "b.map")))
+        Assert.Equal("neu Texture/b.bmp", File.ReadAllText(Path.Combine(Target, "Texture", "b.bmp")))
     End Sub
 
     <Theory, InlineData("001"), InlineData("002")>
@@ -64,12 +64,12 @@ Public Class ClassUnzipTests
     End Sub
 
     <Theory, InlineData("001"), InlineData("002")>
-    Sub ArchiveThatCannotBeOpened_RaisesNoUnzipFinished(library As String)
+    Sub ArchiveThatCannotBeOpened_FinishesWithAnError(library As String)
         Directory.CreateDirectory(Target)
         Dim zip As String = Path.Combine(Target, "kaputt.zip")
         File.WriteAllText(zip, "kein Archiv")
         Unzip(library, zip)
-        Assert.Null(Finished)
+        Assert.Equal({0, 1}, Finished)
         Assert.Empty(Progress)
     End Sub
 

@@ -40,6 +40,7 @@ Public Class ClassUnzip
                         If path.EndsWith("\") Then
                             My.Computer.FileSystem.CreateDirectory(targetPath)
                         Else
+                            My.Computer.FileSystem.CreateDirectory(System.IO.Path.GetDirectoryName(targetPath))
                             file.ExtractToFile(targetPath)
                         End If
                         extracted += 1
@@ -52,9 +53,11 @@ Public Class ClassUnzip
                     End Try
                 Next
             End Using
-            RaiseEvent UnzipFinished(extracted, errors)
         Catch ex As Exception
+            ' An archive that cannot be opened or read counts as one error.
+            errors += 1
         End Try
+        RaiseEvent UnzipFinished(extracted, errors)
     End Sub
 
     Private Shared Function IsInsideFolder(ByVal baseFolder As String, ByVal targetPath As String) As Boolean

@@ -36,10 +36,11 @@ Public Class ClassUnzip
                     End Try
                 Next
             End Using
-            ' Not raised when the archive cannot be opened, because that exception is swallowed.
-            RaiseEvent UnzipFinished(extractCount, errors)
         Catch ex As Exception
+            ' An archive that cannot be opened or read counts as one error.
+            errors += 1
         End Try
+        RaiseEvent UnzipFinished(extractCount, errors)
     End Sub
 
     Private Shared Function ResolveEntryPath(ByVal baseDir As String, ByVal entryName As String) As String
