@@ -38,6 +38,21 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub Step3_FailedDownloadStopsBeforeTheInstall()
+        Dim omsi As String = CopyOmsi()
+        RunForm(Sub(f)
+                    f.txt_s1_omsipath.Text = omsi
+                    f.cmd_s1_weiter.PerformClick()
+                    f.cmd_s2_weiter.PerformClick()
+                    ' A folder where the .hof file is to be written makes its download fail.
+                    Directory.CreateDirectory(TempFolder & "Musterstadt.hof")
+                    PumpUntil(Function() f.lbl_s3_progress.Text.StartsWith("Download fehlgeschlagen") OrElse f.MetroTabControl1.SelectedTab IsNot f.tp_3)
+                    Assert.Same(f.tp_3, f.MetroTabControl1.SelectedTab)
+                    Assert.False(File.Exists(Path.Combine(omsi, "Maps", "Musterstadt", "tile_1_0.map")))
+                End Sub)
+    End Sub
+
+    <Fact>
     Sub Step5_ListsMissingAddonsUntilTheyAreAdded()
         Dim omsi As String = CopyOmsi()
         RunForm(Sub(f)
@@ -47,6 +62,7 @@ Public Class Form1Tests
                     Assert.Equal({"Texture\asphalt_detail.bmp"}, f.lb_textures.Items.Cast(Of String)())
                     Assert.False(f.cmd_s5_weiter.Enabled)
                     My.Computer.FileSystem.CopyDirectory(Path.Combine(Stubs, "omsi-addon"), omsi, True)
+                    f.cmd_s5_refresh.PerformClick()
                     f.cmd_s5_refresh.PerformClick()
                     PumpUntil(Function() f.cmd_s5_weiter.Enabled)
                     Assert.Equal(0, f.lb_objects.Items.Count + f.lb_splines.Items.Count + f.lb_textures.Items.Count)
@@ -71,8 +87,11 @@ Public Class Form1Tests
         My.Computer.FileSystem.CopyDirectory(Path.Combine(Stubs, "omsi-addon"), omsi, True)
         RunForm(Sub(f)
                     InstallTo(f, omsi)
+                    File.WriteAllText(TempFolder & "AILists\Leer.cfg", "[ailist]" & vbNewLine & "Musterstadt" & vbNewLine & "Leer" & vbNewLine & "0" & vbNewLine)
                     f.cmd_s5_weiter.PerformClick()
-                    Assert.Equal({"Ferien", "Standard"}, f.cmb_s6_ailists.Items.Cast(Of String)().OrderBy(Function(s) s))
+                    Assert.Equal({"Ferien", "Leer", "Standard"}, f.cmb_s6_ailists.Items.Cast(Of String)().OrderBy(Function(s) s))
+                    f.cmb_s6_ailists.SelectedItem = "Leer"
+                    Assert.Equal(0, f.lv_ailist.Items.Count)
                     f.cmb_s6_ailists.SelectedItem = "Standard"
                     Assert.Equal({"Stadtbusse Musterstadt", "Betriebshof Musterstadt"}, f.lv_ailist.Groups.Cast(Of ListViewGroup)().Select(Function(g) g.Header.Trim()))
                     Assert.Equal(5, f.lv_ailist.Items.Count)

@@ -38,7 +38,7 @@ Module Gui
                              done.Set()
                          End Try
                      End Sub)
-            done.Wait()
+            If Not done.Wait(TimeSpan.FromMinutes(3)) Then Throw New TimeoutException("the form hangs")
         End Using
         If err IsNot Nothing Then Throw New Exception(err.ToString())
     End Sub

@@ -107,6 +107,10 @@ Public Class Form1
     End Sub
 
     Private Sub client_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles client.DownloadFileCompleted
+        If e.Error IsNot Nothing Then
+            lbl_s3_progress.Text = "Download fehlgeschlagen: " & e.Error.Message
+            Return
+        End If
         If dlstate = 0 Then
             dlstate = 1
             client.DownloadFileAsync(New Uri(My.Resources.URL_Hof), path & "\" & My.Resources.MapName & ".hof")
@@ -361,7 +365,7 @@ Public Class Form1
     End Sub
 
     Private Sub cmd_s5_refresh_Click(sender As Object, e As EventArgs) Handles cmd_s5_refresh.Click
-        bgw_loadmap.RunWorkerAsync()
+        If Not bgw_loadmap.IsBusy Then bgw_loadmap.RunWorkerAsync()
     End Sub
 
     Private Sub cmd_zwischenablage_object_Click(sender As Object, e As EventArgs) Handles cmd_zwischenablage_object.Click
@@ -425,7 +429,7 @@ Public Class Form1
             ElseIf strinput(i).Trim.Contains("[ailist]") Then
                 Dim cnt As Integer = strinput(i + 3)
                 i = i + 4
-                Do
+                Do While cnt > 0
                     Try
                         lv_ailist.Items.Add(New ListViewItem(strinput(i).Trim.Split(vbTab)(0)))
                     Catch
@@ -433,7 +437,7 @@ Public Class Form1
                     End Try
                     i = i + 1
                     cnt = cnt - 1
-                Loop Until cnt = 0
+                Loop
             End If
             i = i + 1
         Loop Until i >= strinput.Length
