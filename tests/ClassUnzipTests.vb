@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.IO.Compression
 Imports Xunit
 
-' The unzip rules of 001's and 002's ClassUnzip alike.
+' The unzip rules of both ClassUnzip classes alike: the library's (freyfurts) and the installer's (mapinstall).
 Public Class ClassUnzipTests
     Implements IDisposable
     Private ReadOnly Target As String = Path.Combine(Path.GetTempPath(), "unzip-" & Guid.NewGuid().ToString("N"), "target")
@@ -23,7 +23,7 @@ Public Class ClassUnzipTests
     End Function
 
     Sub Unzip(library As String, zip As String)
-        If library = "001" Then
+        If library = "freyfurts" Then
             Dim cu As New freyfurtsr.ClassUnzip
             AddHandler cu.ProgressChanged, Sub(a, o, p) Progress.Add(a & "/" & o & " " & p)
             AddHandler cu.UnzipFinished, Sub(c, e) Finished = {c, e}
@@ -36,7 +36,7 @@ Public Class ClassUnzipTests
         End If
     End Sub
 
-    <Theory, InlineData("001"), InlineData("002")>
+    <Theory, InlineData("freyfurts"), InlineData("mapinstall")>
     Sub FoldersAndFiles_AreCountedAndWritten(library As String)
         Directory.CreateDirectory(Target)
         Unzip(library, MakeZip("Maps/", "Maps/a.map", "Texture/b.bmp"))
@@ -45,7 +45,7 @@ Public Class ClassUnzipTests
         Assert.Equal("neu Texture/b.bmp", File.ReadAllText(Path.Combine(Target, "Texture", "b.bmp")))
     End Sub
 
-    <Theory, InlineData("001"), InlineData("002")>
+    <Theory, InlineData("freyfurts"), InlineData("mapinstall")>
     Sub EntryOutsideTheTarget_IsAnErrorAndNotWritten(library As String)
         Directory.CreateDirectory(Target)
         Unzip(library, MakeZip("Maps/", "..\boese.txt", "Maps/a.map"))
@@ -54,7 +54,7 @@ Public Class ClassUnzipTests
         Assert.False(File.Exists(Path.Combine(Path.GetDirectoryName(Target), "boese.txt")))
     End Sub
 
-    <Theory, InlineData("001"), InlineData("002")>
+    <Theory, InlineData("freyfurts"), InlineData("mapinstall")>
     Sub ExistingFile_IsReplaced(library As String)
         Directory.CreateDirectory(Path.Combine(Target, "Maps"))
         File.WriteAllText(Path.Combine(Target, "Maps", "a.map"), "alt")
@@ -63,7 +63,7 @@ Public Class ClassUnzipTests
         Assert.Equal("neu Maps/a.map", File.ReadAllText(Path.Combine(Target, "Maps", "a.map")))
     End Sub
 
-    <Theory, InlineData("001"), InlineData("002")>
+    <Theory, InlineData("freyfurts"), InlineData("mapinstall")>
     Sub ArchiveThatCannotBeOpened_FinishesWithAnError(library As String)
         Directory.CreateDirectory(Target)
         Dim zip As String = Path.Combine(Target, "kaputt.zip")
