@@ -23,13 +23,9 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub Label1_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles txt_title.MouseDown
-        Dim wMsg, wParam, lParam As Integer
+    Private Sub txt_title_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles txt_title.MouseDown
         ReleaseCapture()
-        wMsg = WM_NCLBUTTONDOWN
-        wParam = HTCAPTION
-        lParam = 0
-        SendMessage(Me.Handle.ToInt32, wMsg, wParam, lParam)
+        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
     'Ende Form Move
 
@@ -217,7 +213,7 @@ Public Class Form1
 
 
 
-    Private Sub cmd_s2_folder_Click_1(sender As Object, e As EventArgs) Handles cmd_s1_folder.Click
+    Private Sub cmd_s1_folder_Click(sender As Object, e As EventArgs) Handles cmd_s1_folder.Click
         Dim fbd As New FolderBrowserDialog
         With fbd
             .SelectedPath = txt_s1_omsipath.Text
